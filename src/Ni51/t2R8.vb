@@ -1,0 +1,75 @@
+Imports System.Data
+Imports System.Data.OleDb
+Namespace Ni51
+Public Class t2R8
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim conn As Object
+        Dim p As String = ComboBox1.Text
+        If ComboBox1.Text = "" Then
+            MsgBox("kindly enter purchase id")
+            ComboBox1.Focus()
+        Else
+
+            Dim cmd As New OleDbCommand
+            Try
+
+                cmd.Connection = conn
+                cmd.CommandText = "delete from purchase where purchase_id = ?"
+                ' OleDb binds parameters by position, not name, so this value fills the single ?
+                ' placeholder.
+                cmd.Parameters.AddWithValue("?", p)
+                ' The returned row count is not checked, so the success message also shows when no
+                ' purchase matched.
+                cmd.ExecuteNonQuery()
+                MsgBox("DATA DELETED SUCCESSFULLY")
+                ' A refresh error is reported on its own and does not undo the delete already
+                ' done.
+                Try
+                    Dim da1 As New OleDbDataAdapter
+                    Dim da2 As New OleDbDataAdapter
+                    Dim dt1 As New DataTable
+                    Dim dt2 As New DataTable
+                    da1.Fill(dt1)
+                    da2.Fill(dt2)
+                    DataGridView1.DataSource = dt1
+                    ComboBox1.DataSource = dt2
+                    ComboBox1.DisplayMember = "purchase_id"
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+
+
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Button1 repeats these steps after a delete; keep both in step.
+    ''' </summary>
+    Private Sub delete_purchase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Try
+            Dim da1 As New OleDbDataAdapter
+            Dim da2 As New OleDbDataAdapter
+            Dim dt1 As New DataTable
+            Dim dt2 As New DataTable
+            da1.Fill(dt1)
+            da2.Fill(dt2)
+            DataGridView1.DataSource = dt1
+            ComboBox1.DataSource = dt2
+            ComboBox1.DisplayMember = "purchase_id"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+End Class
+End Namespace
