@@ -1,0 +1,26 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Drives the program's windows as a user would: shows them and answers their message boxes.
+Module TestForms
+    ' Runs the action and closes each message box it shows; returns their texts.
+    Function Messages(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                If box IsNot Nothing Then
+                    texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                    box.Close()
+                End If
+            End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return texts
+    End Function
+
+    Function Shown(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().SingleOrDefault(Function(f) f.Visible)
+    End Function
+End Module
