@@ -2,6 +2,23 @@
 
 ' Drives the program's windows as a user would: shows them and answers their message boxes.
 Module TestForms
+    ' The program's database, reached directly beside its shared connection, which this opens as the start does.
+    Private ReadOnly database As SqliteConnection = OpenDatabase()
+
+    Private Function OpenDatabase() As SqliteConnection
+        conn.Open()
+        Dim direct As New SqliteConnection(Global.My.MySettings.Default.cattleConnectionString)
+        direct.Open()
+        Return direct
+    End Function
+
+    ' Runs SQL on the database directly; returns the first value it gives.
+    Function Sql(ByVal text As String) As Object
+        Using command As New SqliteCommand(text, database)
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
     ' Runs the action and closes each message box it shows; returns their texts.
     Function Messages(ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)
@@ -18,6 +35,10 @@ Module TestForms
         action()
         timer.Dispose()
         Return texts
+    End Function
+
+    Function Column(ByVal grid As DataGridView, ByVal name As String) As String
+        Return String.Join(",", grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(name).Value))
     End Function
 
     Function Shown(Of T As Form)() As T

@@ -12,7 +12,7 @@ Public Class display_breeding
     ''' </summary>
     Private Sub display_breeding_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim cmds As OleDbDataAdapter = New OleDbDataAdapter()
+            Dim cmds As OleDbDataAdapter = New OleDbDataAdapter("select * from breeding", conn)
             Dim dtt As New DataTable
 
             cmds.Fill(dtt)

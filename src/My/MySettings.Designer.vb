@@ -17,5 +17,13 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/cattle.db")>  _
+        Public ReadOnly Property cattleConnectionString() As String
+            Get
+                Return CType(Me("cattleConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace

@@ -4,7 +4,6 @@ Namespace Ni51
 Public Class t2R8
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim conn As Object
         Dim p As String = ComboBox1.Text
         If ComboBox1.Text = "" Then
             MsgBox("kindly enter purchase id")
@@ -26,8 +25,8 @@ Public Class t2R8
                 ' A refresh error is reported on its own and does not undo the delete already
                 ' done.
                 Try
-                    Dim da1 As New OleDbDataAdapter
-                    Dim da2 As New OleDbDataAdapter
+                    Dim da1 As New OleDbDataAdapter("select * from purchase", conn)
+                    Dim da2 As New OleDbDataAdapter("select purchase_id from purchase", conn)
                     Dim dt1 As New DataTable
                     Dim dt2 As New DataTable
                     da1.Fill(dt1)
@@ -53,8 +52,8 @@ Public Class t2R8
     Private Sub delete_purchase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
-            Dim da1 As New OleDbDataAdapter
-            Dim da2 As New OleDbDataAdapter
+            Dim da1 As New OleDbDataAdapter("select * from purchase", conn)
+            Dim da2 As New OleDbDataAdapter("select purchase_id from purchase", conn)
             Dim dt1 As New DataTable
             Dim dt2 As New DataTable
             da1.Fill(dt1)

@@ -11,7 +11,7 @@ Public Class display_milking
 
     Private Sub display_milking_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim cmds As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter()
+            Dim cmds As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("select * from milking", conn)
             Dim dtt As New DataTable
 
             cmds.Fill(dtt)
