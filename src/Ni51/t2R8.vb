@@ -18,10 +18,11 @@ Public Class t2R8
                 ' OleDb binds parameters by position, not name, so this value fills the single ?
                 ' placeholder.
                 cmd.Parameters.AddWithValue("?", p)
-                ' The returned row count is not checked, so the success message also shows when no
-                ' purchase matched.
-                cmd.ExecuteNonQuery()
-                MsgBox("DATA DELETED SUCCESSFULLY")
+                If cmd.ExecuteNonQuery() = 0 Then
+                    MsgBox("no purchase has this id")
+                Else
+                    MsgBox("DATA DELETED SUCCESSFULLY")
+                End If
                 ' A refresh error is reported on its own and does not undo the delete already
                 ' done.
                 Try
