@@ -2,9 +2,6 @@
 Partial Class main_menu
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
-
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Button1 = New System.Windows.Forms.Button()
