@@ -22,18 +22,18 @@ Module TestForms
     ' Runs the action and closes each message box it shows; returns their texts.
     Function Messages(ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
-                If box IsNot Nothing Then
-                    texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
-                    box.Close()
-                End If
-            End Sub
-        timer.Start()
-        action()
-        timer.Dispose()
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                    If box IsNot Nothing Then
+                        texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                        box.Close()
+                    End If
+                End Sub
+            timer.Start()
+            action()
+        End Using
         Return texts
     End Function
 
