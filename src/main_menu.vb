@@ -9,6 +9,6 @@ Public Class main_menu
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        My.Forms.t2R8.Show()
+        My.Forms.delete_purchase.Show()
     End Sub
 End Class

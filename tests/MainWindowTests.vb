@@ -11,7 +11,7 @@ Public Class MainWindowTests
         Dim breeding = Shown(Of Kn6.display_breeding)()
         Assert.NotNull(breeding)
         Assert.NotNull(Shown(Of b8T.display_milking)())
-        Assert.NotNull(Shown(Of Ni51.t2R8)())
+        Assert.NotNull(Shown(Of Ni51.delete_purchase)())
 
         breeding.Button1.PerformClick()
         Assert.Null(Shown(Of Kn6.display_breeding)())

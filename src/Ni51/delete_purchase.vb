@@ -1,7 +1,7 @@
 Imports System.Data
 Imports System.Data.OleDb
 Namespace Ni51
-Public Class t2R8
+Public Class delete_purchase
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim p As String = ComboBox1.Text

@@ -1,6 +1,6 @@
 Namespace Ni51
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class t2R8
+Partial Class delete_purchase
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
