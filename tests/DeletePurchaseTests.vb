@@ -1,7 +1,7 @@
 Public Class DeletePurchaseTests
     Implements IDisposable
 
-    Private ReadOnly window As New Ni51.delete_purchase()
+    Private ReadOnly window As New Purchase.delete_purchase()
 
     Public Sub New()
         Sql("delete from purchase; insert into purchase (purchase_id, cow_id) values (1, 11), (2, 12), (3, 13)")

@@ -1,7 +1,7 @@
 Public Class DisplayTests
     <Theory>
-    <InlineData(GetType(Kn6.display_breeding), "breeding")>
-    <InlineData(GetType(b8T.display_milking), "milking")>
+    <InlineData(GetType(Breeding.display_breeding), "breeding")>
+    <InlineData(GetType(Milking.display_milking), "milking")>
     Public Sub LoadShowsEveryRowOfItsTable(ByVal window As Type, ByVal table As String)
         Sql("delete from breeding; delete from milking; insert into " & table & " (cow_id) values (11), (12)")
         Using form = CType(Activator.CreateInstance(window), Form)
@@ -11,8 +11,8 @@ Public Class DisplayTests
     End Sub
 
     <Theory>
-    <InlineData(GetType(Kn6.display_breeding), "breeding")>
-    <InlineData(GetType(b8T.display_milking), "milking")>
+    <InlineData(GetType(Breeding.display_breeding), "breeding")>
+    <InlineData(GetType(Milking.display_milking), "milking")>
     Public Sub UnreadableTableIsReportedAndLeavesTheGridEmpty(ByVal window As Type, ByVal table As String)
         Sql("alter table " & table & " rename to unread")
         Try

@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Namespace Kn6
+Namespace Breeding
 Public Class display_breeding
 
 

@@ -1,6 +1,6 @@
 Imports System.Data
 Imports System.Data.OleDb
-Namespace Ni51
+Namespace Purchase
 Public Class delete_purchase
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -1,4 +1,4 @@
-Namespace b8T
+Namespace Milking
 Public Class display_milking
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick

@@ -1,4 +1,4 @@
-Namespace Ni51
+Namespace Purchase
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class delete_purchase
     Inherits System.Windows.Forms.Form
